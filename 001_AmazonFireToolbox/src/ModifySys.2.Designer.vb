@@ -1,0 +1,56 @@
+Partial Class ModifySys
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents pnlSysUI As System.Windows.Forms.Panel
+    Friend WithEvents CheckPowerNoti As System.ComponentModel.BackgroundWorker
+    Friend WithEvents CheckBatteryIcon As System.ComponentModel.BackgroundWorker
+    Friend WithEvents CheckdontDisturb As System.ComponentModel.BackgroundWorker
+    Friend WithEvents CheckNaviBar As System.ComponentModel.BackgroundWorker
+    Friend WithEvents CheckSysClock As System.ComponentModel.BackgroundWorker
+    Friend WithEvents ToggleNavibar As System.ComponentModel.BackgroundWorker
+    Friend WithEvents ToggleBatteryIcon As System.ComponentModel.BackgroundWorker
+    Friend WithEvents ToggleClock As System.ComponentModel.BackgroundWorker
+    Friend WithEvents TogglePower As System.ComponentModel.BackgroundWorker
+    Friend WithEvents ToggleDoNotDisturb As System.ComponentModel.BackgroundWorker
+    Friend WithEvents gbRestore As GroupBox
+    Friend WithEvents lblRestore As Label
+    Friend WithEvents Load6 As PictureBox
+    Friend WithEvents PictureBox8 As PictureBox
+    Friend WithEvents Label9 As Label
+    Friend WithEvents Toggle5 As PictureBox
+    Friend WithEvents lblStatusBar As Label
+    Friend WithEvents CheckStatusBar As System.ComponentModel.BackgroundWorker
+    Friend WithEvents ToggleStatusBar As System.ComponentModel.BackgroundWorker
+    Friend WithEvents Label5 As Label
+    Friend WithEvents Label13 As Label
+    Friend WithEvents lblRunModifer As Label
+    Friend WithEvents CheckAndroidVer As System.ComponentModel.BackgroundWorker
+    Friend WithEvents Toggle8 As PictureBox
+    Friend WithEvents Label15 As Label
+    Friend WithEvents PictureBox10 As PictureBox
+    Friend WithEvents lblDashIcon As Label
+    Friend WithEvents CheckDeviceDash As System.ComponentModel.BackgroundWorker
+    Friend WithEvents ToggleDashIcon As System.ComponentModel.BackgroundWorker
+    Friend WithEvents PictureBox2 As PictureBox
+    Friend WithEvents Label14 As Label
+    Friend WithEvents cbScale As ComboBox
+    Friend WithEvents lblAnimScale As Label
+    Friend WithEvents CheckAnimScale As System.ComponentModel.BackgroundWorker
+    Friend WithEvents ToggleAnimationScale As System.ComponentModel.BackgroundWorker
+    Friend WithEvents lblNetwork As Label
+    Friend WithEvents pnlNetwork As Panel
+    Friend WithEvents pbLoadDns As PictureBox
+    Friend WithEvents lblToggleDns As Label
+    Friend WithEvents cbResolver As ComboBox
+    Friend WithEvents lblDNS As Label
+    Friend WithEvents CheckResolver As System.ComponentModel.BackgroundWorker
+    Friend WithEvents ToggleResolver As System.ComponentModel.BackgroundWorker
+    Friend WithEvents Toggle10 As PictureBox
+    Friend WithEvents Label16 As Label
+    Friend WithEvents PictureBox7 As PictureBox
+    Friend WithEvents Label17 As Label
+    Friend WithEvents CheckDisTimeout As System.ComponentModel.BackgroundWorker
+    Friend WithEvents ToggleDisTimeout As System.ComponentModel.BackgroundWorker
+    Friend WithEvents cbTimeout As ComboBox
+    Friend WithEvents pnlCustTimeout As Panel
+End Class
