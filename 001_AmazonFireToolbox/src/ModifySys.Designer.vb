@@ -1,5 +1,22 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class ModifySys
     Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
 
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
@@ -2058,4 +2075,175 @@ Partial Class ModifySys
         Me.PerformLayout()
 
     End Sub
+
+    Friend WithEvents pnlSysUI As System.Windows.Forms.Panel
+    Friend WithEvents CheckPowerNoti As System.ComponentModel.BackgroundWorker
+    Friend WithEvents CheckBatteryIcon As System.ComponentModel.BackgroundWorker
+    Friend WithEvents CheckdontDisturb As System.ComponentModel.BackgroundWorker
+    Friend WithEvents CheckNaviBar As System.ComponentModel.BackgroundWorker
+    Friend WithEvents CheckSysClock As System.ComponentModel.BackgroundWorker
+    Friend WithEvents ToggleNavibar As System.ComponentModel.BackgroundWorker
+    Friend WithEvents ToggleBatteryIcon As System.ComponentModel.BackgroundWorker
+    Friend WithEvents ToggleClock As System.ComponentModel.BackgroundWorker
+    Friend WithEvents TogglePower As System.ComponentModel.BackgroundWorker
+    Friend WithEvents ToggleDoNotDisturb As System.ComponentModel.BackgroundWorker
+    Friend WithEvents gbRestore As GroupBox
+    Friend WithEvents lblRestore As Label
+    Friend WithEvents Load6 As PictureBox
+    Friend WithEvents PictureBox8 As PictureBox
+    Friend WithEvents Label9 As Label
+    Friend WithEvents Toggle5 As PictureBox
+    Friend WithEvents lblStatusBar As Label
+    Friend WithEvents CheckStatusBar As System.ComponentModel.BackgroundWorker
+    Friend WithEvents ToggleStatusBar As System.ComponentModel.BackgroundWorker
+    Friend WithEvents Label5 As Label
+    Friend WithEvents Label13 As Label
+    Friend WithEvents lblRunModifer As Label
+    Friend WithEvents CheckAndroidVer As System.ComponentModel.BackgroundWorker
+    Friend WithEvents Toggle8 As PictureBox
+    Friend WithEvents Label15 As Label
+    Friend WithEvents PictureBox10 As PictureBox
+    Friend WithEvents lblDashIcon As Label
+    Friend WithEvents CheckDeviceDash As System.ComponentModel.BackgroundWorker
+    Friend WithEvents ToggleDashIcon As System.ComponentModel.BackgroundWorker
+    Friend WithEvents PictureBox2 As PictureBox
+    Friend WithEvents Label14 As Label
+    Friend WithEvents cbScale As ComboBox
+    Friend WithEvents lblAnimScale As Label
+    Friend WithEvents CheckAnimScale As System.ComponentModel.BackgroundWorker
+    Friend WithEvents ToggleAnimationScale As System.ComponentModel.BackgroundWorker
+    Friend WithEvents lblNetwork As Label
+    Friend WithEvents pnlNetwork As Panel
+    Friend WithEvents pbLoadDns As PictureBox
+    Friend WithEvents lblToggleDns As Label
+    Friend WithEvents cbResolver As ComboBox
+    Friend WithEvents lblDNS As Label
+    Friend WithEvents CheckResolver As System.ComponentModel.BackgroundWorker
+    Friend WithEvents ToggleResolver As System.ComponentModel.BackgroundWorker
+    Friend WithEvents Toggle10 As PictureBox
+    Friend WithEvents Label16 As Label
+    Friend WithEvents PictureBox7 As PictureBox
+    Friend WithEvents Label17 As Label
+    Friend WithEvents CheckDisTimeout As System.ComponentModel.BackgroundWorker
+    Friend WithEvents ToggleDisTimeout As System.ComponentModel.BackgroundWorker
+    Friend WithEvents cbTimeout As ComboBox
+    Friend WithEvents pnlCustTimeout As Panel
+    Friend WithEvents Label6 As Label
+    Friend WithEvents btnBack As Button
+    Friend WithEvents lblAutoUpdates As Label
+    Friend WithEvents Label1 As Label
+    Friend WithEvents Label3 As Label
+    Friend WithEvents Label2 As Label
+    Friend WithEvents Label7 As Label
+    Friend WithEvents CheckAUpdates As System.ComponentModel.BackgroundWorker
+    Friend WithEvents AUpdates As System.ComponentModel.BackgroundWorker
+    Friend WithEvents lblOTA As Label
+    Friend WithEvents CheckOTA As System.ComponentModel.BackgroundWorker
+    Friend WithEvents ToggleOTA As System.ComponentModel.BackgroundWorker
+    Friend WithEvents Load2 As PictureBox
+    Friend WithEvents Load3 As PictureBox
+    Friend WithEvents lblTogg3 As Label
+    Friend WithEvents lblTogg2 As Label
+    Friend WithEvents lblUnknownSource As Label
+    Friend WithEvents lblTogg4 As Label
+    Friend WithEvents Load4 As PictureBox
+    Friend WithEvents CheckUnkownSources As System.ComponentModel.BackgroundWorker
+    Friend WithEvents ToggleUnknownSources As System.ComponentModel.BackgroundWorker
+    Friend WithEvents lblTogg5 As Label
+    Friend WithEvents Load5 As PictureBox
+    Friend WithEvents lblSearchbar As Label
+    Friend WithEvents ChecksearchBar As System.ComponentModel.BackgroundWorker
+    Friend WithEvents ToggleSearchbar As System.ComponentModel.BackgroundWorker
+    Friend WithEvents btnToggleMore As Button
+    Friend WithEvents gbOptions As GroupBox
+    Friend WithEvents btnRestoreDef As Button
+    Friend WithEvents Label19 As Label
+    Friend WithEvents cbAlexa As CheckBox
+    Friend WithEvents RestoreDefaults As System.ComponentModel.BackgroundWorker
+    Friend WithEvents Label4 As Label
+    Friend WithEvents Toggle2 As PictureBox
+    Friend WithEvents Toggle1 As PictureBox
+    Friend WithEvents Toggle3 As PictureBox
+    Friend WithEvents Toggle4 As PictureBox
+    Friend WithEvents lblGeneral As Label
+    Friend WithEvents lblSysUI As Label
+    Friend WithEvents CheckStatus As System.ComponentModel.BackgroundWorker
+    Friend WithEvents Label8 As Label
+    Friend WithEvents PictureBox1 As PictureBox
+    Friend WithEvents cbNavbar As ComboBox
+    Friend WithEvents lblNavbar As Label
+    Friend WithEvents Toggle7 As PictureBox
+    Friend WithEvents Toggle6 As PictureBox
+    Friend WithEvents Label10 As Label
+    Friend WithEvents PictureBox4 As PictureBox
+    Friend WithEvents lblPowerNoti As Label
+    Friend WithEvents lblTogg1 As Label
+    Friend WithEvents Label11 As Label
+    Friend WithEvents PictureBox6 As PictureBox
+    Friend WithEvents Load1 As PictureBox
+    Friend WithEvents cbSysClock As ComboBox
+    Friend WithEvents lbldontDisturb As Label
+    Friend WithEvents lblSysClock As Label
+    Friend WithEvents lblToggNightMode As Label
+    Friend WithEvents ToggNightMode As PictureBox
+    Friend WithEvents LoadNightMode As PictureBox
+    Friend WithEvents lblNightMode As Label
+    Friend WithEvents RadioButton2 As RadioButton
+    Friend WithEvents RadioButton1 As RadioButton
+    Friend WithEvents Button2 As Button
+    Friend WithEvents Label33 As Label
+    Friend WithEvents pbLoadWiFi As PictureBox
+    Friend WithEvents lblToggleWiFi As Label
+    Friend WithEvents pbWiFiToggle As PictureBox
+    Friend WithEvents lblWiFi As Label
+    Friend WithEvents Label31 As Label
+    Friend WithEvents pbLoadGps As PictureBox
+    Friend WithEvents lblToggleGps As Label
+    Friend WithEvents pbGpsToggle As PictureBox
+    Friend WithEvents lblGps As Label
+    Friend WithEvents Label23 As Label
+    Friend WithEvents Button1 As Button
+    Friend WithEvents Label22 As Label
+    Friend WithEvents nudSec As NumericUpDown
+    Friend WithEvents nudMin As NumericUpDown
+    Friend WithEvents Label21 As Label
+    Friend WithEvents Label20 As Label
+    Friend WithEvents Label18 As Label
+    Friend WithEvents nudHour As NumericUpDown
+    Friend WithEvents CheckLocation As System.ComponentModel.BackgroundWorker
+    Friend WithEvents ToggleGps As System.ComponentModel.BackgroundWorker
+    Friend WithEvents lblDisplay As Label
+    Friend WithEvents pnlDisplay As Panel
+    Friend WithEvents btnReOverscan As Button
+    Friend WithEvents pbScanLoad As PictureBox
+    Friend WithEvents lblScanToggle As Label
+    Friend WithEvents btnSetOverscan As Button
+    Friend WithEvents nudLanWidth As NumericUpDown
+    Friend WithEvents nudLanHeight As NumericUpDown
+    Friend WithEvents Label28 As Label
+    Friend WithEvents Label29 As Label
+    Friend WithEvents nudPorWidth As NumericUpDown
+    Friend WithEvents nudPorHeight As NumericUpDown
+    Friend WithEvents Label27 As Label
+    Friend WithEvents Label26 As Label
+    Friend WithEvents Label25 As Label
+    Friend WithEvents Label24 As Label
+    Friend WithEvents lblDefDensity As Label
+    Friend WithEvents lblDensity As Label
+    Friend WithEvents nudDensity As NumericUpDown
+    Friend WithEvents pbDenLoad As PictureBox
+    Friend WithEvents lblDenToggle As Label
+    Friend WithEvents btnRestoreDen As Button
+    Friend WithEvents btnChangeDen As Button
+    Friend WithEvents Label12 As Label
+    Friend WithEvents Label30 As Label
+    Friend WithEvents CheckDensity As System.ComponentModel.BackgroundWorker
+    Friend WithEvents ToggleDensity As System.ComponentModel.BackgroundWorker
+    Friend WithEvents ToggleOverscan As System.ComponentModel.BackgroundWorker
+    Friend WithEvents CheckOverscan As System.ComponentModel.BackgroundWorker
+    Friend WithEvents CheckNightMode As System.ComponentModel.BackgroundWorker
+    Friend WithEvents ToggleNightMode As System.ComponentModel.BackgroundWorker
+    Friend WithEvents ToggleAutoWiFi As System.ComponentModel.BackgroundWorker
+    Friend WithEvents CheckWiFi As System.ComponentModel.BackgroundWorker
+    Friend WithEvents Label32 As Label
 End Class

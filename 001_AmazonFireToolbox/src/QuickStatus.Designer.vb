@@ -1,5 +1,22 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class QuickStatus
     Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
 
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
@@ -1038,4 +1055,76 @@ Partial Class QuickStatus
 
     End Sub
 
+    Friend WithEvents Label6 As Label
+    Friend WithEvents btnBack As Button
+    Friend WithEvents Label1 As Label
+    Friend WithEvents Label2 As Label
+    Friend WithEvents Label5 As Label
+    Friend WithEvents Label7 As Label
+    Friend WithEvents ADBStream As System.ComponentModel.BackgroundWorker
+    Friend WithEvents Label4 As Label
+    Friend WithEvents Label8 As Label
+    Friend WithEvents Button6 As Button
+    Friend WithEvents Button2 As Button
+    Friend WithEvents Label3 As Label
+    Friend WithEvents Label19 As Label
+    Friend WithEvents btnRestoreDef As Button
+    Friend WithEvents Button4 As Button
+    Friend WithEvents InstallAutomate As System.ComponentModel.BackgroundWorker
+    Friend WithEvents Label9 As Label
+    Friend WithEvents pnlTileMgr As Panel
+    Friend WithEvents Button15 As Button
+    Friend WithEvents Button14 As Button
+    Friend WithEvents Button13 As Button
+    Friend WithEvents Button12 As Button
+    Friend WithEvents Button3 As Button
+    Friend WithEvents PictureBox1 As PictureBox
+    Friend WithEvents lblTask As Label
+    Friend WithEvents rbOutput As RichTextBox
+    Friend WithEvents AnimatePanel As System.ComponentModel.BackgroundWorker
+    Friend WithEvents Label10 As Label
+    Friend WithEvents lblNavbar As Label
+    Friend WithEvents pnlSysUI As Panel
+    Friend WithEvents Button7 As Button
+    Friend WithEvents Label13 As Label
+    Friend WithEvents ComboBox1 As ComboBox
+    Friend WithEvents ListBox3 As ListBox
+    Friend WithEvents ListBox4 As ListBox
+    Friend WithEvents Load2 As PictureBox
+    Friend WithEvents Button11 As Button
+    Friend WithEvents Label21 As Label
+    Friend WithEvents lblTogg2 As Label
+    Friend WithEvents Button10 As Button
+    Friend WithEvents Label20 As Label
+    Friend WithEvents Button9 As Button
+    Friend WithEvents GroupBox1 As GroupBox
+    Friend WithEvents Button5 As Button
+    Friend WithEvents Label11 As Label
+    Friend WithEvents Label12 As Label
+    Friend WithEvents ReadnavConfiguration As System.ComponentModel.BackgroundWorker
+    Friend WithEvents ApplyNavbar As System.ComponentModel.BackgroundWorker
+    Friend WithEvents pnlIndIcons As Panel
+    Friend WithEvents lblRecentPath As Label
+    Friend WithEvents lblHomePath As Label
+    Friend WithEvents lblBackPath As Label
+    Friend WithEvents Label17 As Label
+    Friend WithEvents Label16 As Label
+    Friend WithEvents Label15 As Label
+    Friend WithEvents btnindBack As Label
+    Friend WithEvents pbRight As PictureBox
+    Friend WithEvents pbLeft As PictureBox
+    Friend WithEvents pbMiddle As PictureBox
+    Friend WithEvents btnindHome As Label
+    Friend WithEvents btnIndRecents As Label
+    Friend WithEvents TextBox4 As TextBox
+    Friend WithEvents btnBrowsePack As Label
+    Friend WithEvents Label14 As Label
+    Friend WithEvents Panel2 As Panel
+    Friend WithEvents CheckBox2 As CheckBox
+    Friend WithEvents Button8 As Button
+    Friend WithEvents ToolTip1 As ToolTip
+    Friend WithEvents Button16 As Button
+    Friend WithEvents Button17 As Button
+    Friend WithEvents Button18 As Button
+    Friend WithEvents Button19 As Button
 End Class

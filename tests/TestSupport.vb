@@ -1,0 +1,76 @@
+Imports System.Threading
+Imports AmazonFireToolbox
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' A program folder and a stand-in device of each test's own, a message pump, and a click on a
+''' button of whatever window is open.
+''' </summary>
+Module TestSupport
+    ''' <summary>
+    ''' Makes a program folder holding bin\Settings\Settings.txt with these lines, the Automate flow
+    ''' and adb\, points both programs at it and gives the stand-in device a fresh state folder.
+    ''' </summary>
+    Function MakeRoot(ParamArray settings As String()) As String
+        Dim root As String = Path.Combine(Path.GetTempPath(), "toolbox-" & Path.GetRandomFileName())
+        Directory.CreateDirectory(Path.Combine(root, "bin", "Settings"))
+        Directory.CreateDirectory(Path.Combine(root, "bin", "Automate", "Flows"))
+        Directory.CreateDirectory(Path.Combine(root, "adb"))
+        File.WriteAllLines(Path.Combine(root, "bin", "Settings", "Settings.txt"), settings)
+        File.WriteAllText(Path.Combine(root, "bin", "Automate", "Flows", "Custom Tile.flo"), "")
+        MainMenu.rootDirectory = root
+        QuickStatus.rootDirectory = root
+        TBShortcut.rootDirectory = root
+        AmazonFireToolbox.ApplyTheme.rootDirectory = root
+        ToolboxUpdater.ApplyTheme.rootDirectory = root
+        Environment.SetEnvironmentVariable("ADB_STANDIN_DIR", Path.Combine(root, "device"))
+        Return root
+    End Function
+
+    ''' <summary>Writes one file of the stand-in device's state, such as "current-user".</summary>
+    Sub SetDevice(name As String, content As String)
+        Dim file As String = Path.Combine(Environment.GetEnvironmentVariable("ADB_STANDIN_DIR"), name)
+        Directory.CreateDirectory(Path.GetDirectoryName(file))
+        IO.File.WriteAllText(file, content)
+    End Sub
+
+    ''' <summary>Runs this thread's messages until the condition holds.</summary>
+    Sub PumpUntil(condition As Func(Of Boolean), Optional seconds As Integer = 30)
+        Dim deadline As DateTime = DateTime.Now.AddSeconds(seconds)
+        While Not condition()
+            If DateTime.Now > deadline Then Throw New TimeoutException("condition not met")
+            Application.DoEvents()
+            Thread.Sleep(10)
+        End While
+    End Sub
+
+    ''' <summary>
+    ''' Clicks the button with this text as soon as an open window holds a visible one, also from
+    ''' within a modal dialog's loop.
+    ''' </summary>
+    Sub ClickWhenShown(buttonText As String)
+        Dim timer As New Windows.Forms.Timer() With {.Interval = 100}
+        AddHandler timer.Tick,
+            Sub()
+                For Each window As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                    Dim button As Button = FindButton(window, buttonText)
+                    If button IsNot Nothing Then
+                        timer.Dispose()
+                        button.PerformClick()
+                        Return
+                    End If
+                Next
+            End Sub
+        timer.Start()
+    End Sub
+
+    Private Function FindButton(parent As Control, buttonText As String) As Button
+        For Each child As Control In parent.Controls
+            If TypeOf child Is Button AndAlso child.Text = buttonText AndAlso child.Visible Then Return child
+            Dim found As Button = FindButton(child, buttonText)
+            If found IsNot Nothing Then Return found
+        Next
+        Return Nothing
+    End Function
+End Module
