@@ -58,7 +58,7 @@ Public Class ApplyTheme
         End If
         If ToolboxTheme = "Terminal" Then
             fgcolor = Color.White
-            bkcolor = SystemColors.ActiveCaptionText
+            bkcolor = Color.Black
             SuccessColor = Color.Lime
         ElseIf ToolboxTheme = "ClassicBlue" Then
             fgcolor = Color.White
