@@ -1,7 +1,7 @@
 Partial Public Class QuickStatus
     Inherits System.Windows.Forms.Form
 
-    Public Shared rootDirectory As String
+    Public Shared rootDirectory As String = My.Application.Info.DirectoryPath
 
     Friend WithEvents lblTogg1 As Label
     Friend WithEvents Load1 As PictureBox
@@ -14,7 +14,7 @@ Partial Public Class QuickStatus
     Friend WithEvents gbOptions As GroupBox
     Friend WithEvents Panel1 As Panel
 
-    Private Sub ReadConfiguration_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs)
+    Private Sub ReadConfiguration_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles ReadConfiguration.DoWork
         ' Each name keeps its trailing comma so that Replace("Name,", "") can drop it. The last
         ' entry needs one too, or it could never be removed. What survives this loop becomes the
         ' available list.
@@ -139,7 +139,7 @@ Partial Public Class QuickStatus
         End If
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs)
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         ' A gray button doubles as the busy flag set by the worker. It stops a second
         ' RunWorkerAsync while the first is still running.
         If Button1.ForeColor <> Color.Gray Then
@@ -149,7 +149,7 @@ Partial Public Class QuickStatus
         End If
     End Sub
 
-    Private Sub BackgroundWorker1_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs)
+    Private Sub BackgroundWorker1_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles ApplyTiles.DoWork
         'first get and save all the background worker values prior to calling the background threads. 
         'each thread can only edit whats created or called by its own thread and not that of another from a different function.
         Dim lblCount
@@ -236,11 +236,11 @@ Partial Public Class QuickStatus
     End Sub
 
 
-    Private Sub Label1_Click(sender As Object, e As EventArgs)
+    Private Sub Label1_Click(sender As Object, e As EventArgs) Handles Label1.Click
 
     End Sub
 
-    Private Sub btnToggleMore_Click(sender As Object, e As EventArgs)
+    Private Sub btnToggleMore_Click(sender As Object, e As EventArgs) Handles btnToggleMore.Click
         ' The button text tracks the panel state: ":" means closed and "X" means open.
         If btnToggleMore.Text = ":" Then
             gbOptions.Visible = True
@@ -254,20 +254,20 @@ Partial Public Class QuickStatus
         End If
     End Sub
 
-    Private Sub Button4_Click(sender As Object, e As EventArgs)
+    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
         'moves every added tile back to the available list
         lbAvailable.Items.AddRange(lblAdded.Items)
         lblAdded.Items.Clear()
     End Sub
 
-    Private Sub btnRestoreDef_Click(sender As Object, e As EventArgs)
+    Private Sub btnRestoreDef_Click(sender As Object, e As EventArgs) Handles btnRestoreDef.Click
         ' This moves every available tile into the added list. Nothing is written to the device
         ' here.
         lblAdded.Items.AddRange(lbAvailable.Items)
         lbAvailable.Items.Clear()
     End Sub
 
-    Private Sub Button2_Click(sender As Object, e As EventArgs)
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         ' This writes the stock tile order straight to the device.
         adb("/c adb shell settings --user " & MainMenu.ForegroundUID & " put secure sysui_qs_tiles wifi,bt,airplane,dnd,moonlight,lowpower,camera,rotation", False)
         ' Both lists are emptied before the re-read, because the worker only appends.
@@ -287,15 +287,16 @@ Partial Public Class QuickStatus
         End If
     End Sub
 
-    Private Sub QuickStatus_Shown(sender As Object, e As EventArgs)
+    Private Sub QuickStatus_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         ApplyTheme.SetTheme(Me)
+        ReadConfiguration.RunWorkerAsync()
     End Sub
 
-    Private Sub btnBack_ForeColorChanged(sender As Object, e As EventArgs)
+    Private Sub btnBack_ForeColorChanged(sender As Object, e As EventArgs) Handles btnBack.ForeColorChanged
 
     End Sub
 
-    Private Sub btnBack_Click(sender As Object, e As EventArgs)
+    Private Sub btnBack_Click(sender As Object, e As EventArgs) Handles btnBack.Click
         ' Dispose closes the form and frees its controls.
         Me.Dispose()
     End Sub
