@@ -20,6 +20,7 @@ Module TestSupport
         File.WriteAllLines(Path.Combine(root, "bin", "Settings", "Settings.txt"), settings)
         File.WriteAllText(Path.Combine(root, "bin", "Automate", "Flows", "Custom Tile.flo"), "")
         MainMenu.rootDirectory = root
+        MainMenu.ForegroundUID = "0"
         QuickStatus.rootDirectory = root
         TBShortcut.rootDirectory = root
         AmazonFireToolbox.ApplyTheme.rootDirectory = root
