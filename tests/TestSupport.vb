@@ -11,8 +11,13 @@ Module TestSupport
     ''' <summary>
     ''' Makes a program folder holding bin\Settings\Settings.txt with these lines, the Automate flow
     ''' and adb\, points both programs at it and gives the stand-in device a fresh state folder.
+    ''' Windows left open by earlier tests are closed.
     ''' </summary>
     Function MakeRoot(ParamArray settings As String()) As String
+        ' Earlier tests' windows go, so that the program's hidden forms load afresh.
+        For Each window As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            window.Dispose()
+        Next
         Dim root As String = Path.Combine(Path.GetTempPath(), "toolbox-" & Path.GetRandomFileName())
         Directory.CreateDirectory(Path.Combine(root, "bin", "Settings"))
         Directory.CreateDirectory(Path.Combine(root, "bin", "Automate", "Flows"))
