@@ -53,23 +53,24 @@ Module TestSupport
 
     ''' <summary>
     ''' Clicks the button with this text as soon as an open window holds a visible one, also from
-    ''' within a modal dialog's loop.
+    ''' within a modal dialog's loop. The timer it returns stops once it has clicked.
     ''' </summary>
-    Sub ClickWhenShown(buttonText As String)
+    Function ClickWhenShown(buttonText As String) As Windows.Forms.Timer
         Dim timer As New Windows.Forms.Timer() With {.Interval = 100}
         AddHandler timer.Tick,
             Sub()
                 For Each window As Form In Application.OpenForms.Cast(Of Form)().ToList()
                     Dim button As Button = FindButton(window, buttonText)
                     If button IsNot Nothing Then
-                        timer.Dispose()
+                        timer.Stop()
                         button.PerformClick()
                         Return
                     End If
                 Next
             End Sub
         timer.Start()
-    End Sub
+        Return timer
+    End Function
 
     Private Function FindButton(parent As Control, buttonText As String) As Button
         For Each child As Control In parent.Controls
