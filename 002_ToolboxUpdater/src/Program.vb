@@ -1,11 +1,16 @@
 ''' <summary>
-''' Start of ToolboxUpdater: settles the theme, asks the question given on the command line
-''' (text, caption and, for the OK-only form, "ok") and prints the answer as
-''' "&lt;Button&gt; &lt;DontShowAgain&gt;".
+''' Start of ToolboxUpdater: the hidden ApplyTheme form settles the theme, then the question given
+''' on the command line (text, caption and, for the OK-only form, "ok") is asked and the answer
+''' printed as "&lt;Button&gt; &lt;DontShowAgain&gt;".
 ''' </summary>
 Module Program
     Sub Main(args As String())
-        ApplyTheme.Show()
+        Try
+            ApplyTheme.Show()
+        Catch ex As ObjectDisposedException
+            ' An unsupported theme: ApplyTheme ended the program while it was being shown.
+            Return
+        End Try
         Dim answer = CheckBoxMsgbox.ShowDialog(args(0), args(1), args.Length > 2 AndAlso args(2) = "ok")
         Console.WriteLine($"{answer.Button} {answer.DontShowAgain}")
     End Sub
