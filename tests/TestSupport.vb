@@ -53,16 +53,18 @@ Module TestSupport
 
     ''' <summary>
     ''' Clicks the button with this text as soon as an open window holds a visible one, also from
-    ''' within a modal dialog's loop. The timer it returns stops once it has clicked.
+    ''' within a modal dialog's loop, ticking the named check box first. The timer it returns stops
+    ''' once it has clicked.
     ''' </summary>
-    Function ClickWhenShown(buttonText As String) As Windows.Forms.Timer
+    Function ClickWhenShown(buttonText As String, Optional tickBox As String = Nothing) As Windows.Forms.Timer
         Dim timer As New Windows.Forms.Timer() With {.Interval = 100}
         AddHandler timer.Tick,
             Sub()
                 For Each window As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                    Dim button As Button = FindButton(window, buttonText)
+                    Dim button As Button = FindControl(Of Button)(window, buttonText)
                     If button IsNot Nothing Then
                         timer.Stop()
+                        If tickBox IsNot Nothing Then FindControl(Of CheckBox)(window, tickBox).Checked = True
                         button.PerformClick()
                         Return
                     End If
@@ -72,10 +74,10 @@ Module TestSupport
         Return timer
     End Function
 
-    Private Function FindButton(parent As Control, buttonText As String) As Button
+    Private Function FindControl(Of T As Control)(parent As Control, text As String) As T
         For Each child As Control In parent.Controls
-            If TypeOf child Is Button AndAlso child.Text = buttonText AndAlso child.Visible Then Return child
-            Dim found As Button = FindButton(child, buttonText)
+            If TypeOf child Is T AndAlso child.Text = text AndAlso child.Visible Then Return child
+            Dim found As T = FindControl(Of T)(child, text)
             If found IsNot Nothing Then Return found
         Next
         Return Nothing

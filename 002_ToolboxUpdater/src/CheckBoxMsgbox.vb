@@ -31,9 +31,11 @@ Public Class CheckBoxMsgbox
         FlowLayoutPanel1.Size = New Size(prompt.Width - 15, prompt.Height - 15)
         FlowLayoutPanel1.AutoSize = True
         FlowLayoutPanel1.FlowDirection = FlowDirection.TopDown
+        FlowLayoutPanel1.WrapContents = False
 
         Dim FlowLayoutPanel2 As New FlowLayoutPanel
         FlowLayoutPanel2.AutoSize = True
+        FlowLayoutPanel2.WrapContents = False
 
         ' Created after SetTheme ran, so it copies the prompt colours itself.
         Dim textLabel As New RichTextBox() With {
