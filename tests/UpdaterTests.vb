@@ -84,7 +84,8 @@ Public Class UpdaterTests
         Dim no As Windows.Forms.Timer = ClickWhenShown("No")
         ClickWhenShown("OK")
         Dim answer = CheckBoxMsgbox.ShowDialog("You have the newest version.", "Toolbox Updater", OKMessage:=True)
+        Assert.True(no.Enabled, "a No button was there to click")
         no.Stop()
-        Assert.True(no.Enabled = False AndAlso answer.Button = "Yes")
+        Assert.Equal((False, "Yes"), answer)
     End Sub
 End Class
