@@ -14,4 +14,18 @@ Module AdbCommand
             Return output
         End Using
     End Function
+
+    ''' <summary>
+    ''' The device's current user, from am get-current-user.
+    ''' </summary>
+    Function ForegroundUser() As String
+        ' Empty or non-numeric output falls back to user 0. The empty check is needed because All
+        ' returns True on an empty string.
+        Dim currentuser As String = adb("/c adb shell am get-current-user", False)
+        currentuser = currentuser.TrimEnd().TrimStart()
+        If currentuser = "" OrElse Not currentuser.All(AddressOf Char.IsDigit) Then
+            currentuser = "0"
+        End If
+        Return currentuser
+    End Function
 End Module

@@ -10,12 +10,7 @@ Public Class MainMenu
     Private Sub MainMenu_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ApplyTheme.Show()
         TBShortcut.Show()
-        ' Empty or non-numeric output falls back to user 0, as the tile apply step does.
-        Dim currentuser As String = adb("/c adb shell am get-current-user", False).Trim()
-        If currentuser = "" OrElse Not currentuser.All(AddressOf Char.IsDigit) Then
-            currentuser = "0"
-        End If
-        ForegroundUID = currentuser
+        ForegroundUID = ForegroundUser()
         ApplyTheme.SetTheme(Me)
     End Sub
 

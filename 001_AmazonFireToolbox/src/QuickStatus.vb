@@ -156,13 +156,7 @@ Partial Public Class QuickStatus
         Invoke(Sub() Button1.ForeColor = Color.Gray)
         Invoke(Sub() lblTogg1.Visible = True)
         Invoke(Sub() Load1.Visible = True)
-        ' Empty or non-numeric output falls back to user 0. The empty check is needed because All
-        ' returns True on an empty string.
-        Dim currentuser As String = adb("/c adb shell am get-current-user", False)
-        currentuser = currentuser.TrimEnd().TrimStart()
-        If currentuser = "" OrElse Not currentuser.All(AddressOf Char.IsDigit) Then
-            currentuser = "0"
-        End If
+        Dim currentuser As String = ForegroundUser()
         Dim final As String = ""
 
         Dim x As Integer
