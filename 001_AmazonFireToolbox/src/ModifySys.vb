@@ -38,14 +38,9 @@ Partial Public Class ModifySys
         PutSetting("secure", "icon_blacklist", "'" & String.Join(",", entries) & "'")
     End Sub
 
-    Private Function NavigationHidden() As Boolean
+    Private Function BarHidden(entry As String) As Boolean
         Dim policy As String = GetSetting("global", "policy_control")
-        Return policy.Contains("immersive.navigation") OrElse policy.Contains("immersive.full")
-    End Function
-
-    Private Function StatusBarHidden() As Boolean
-        Dim policy As String = GetSetting("global", "policy_control")
-        Return policy.Contains("immersive.status") OrElse policy.Contains("immersive.full")
+        Return policy.Contains(entry) OrElse policy.Contains("immersive.full")
     End Function
 
     ''' <summary>
@@ -176,11 +171,11 @@ Partial Public Class ModifySys
     End Sub
 
     Private Sub CheckNaviBar_DoWork(sender As Object, e As DoWorkEventArgs) Handles CheckNaviBar.DoWork
-        ShowChoice(lblNavbar, "Navigation Bar", cbNavbar, {"Shown", "Hidden"}, ShownOrHidden(NavigationHidden()))
+        ShowChoice(lblNavbar, "Navigation Bar", cbNavbar, {"Shown", "Hidden"}, ShownOrHidden(BarHidden("immersive.navigation")))
     End Sub
 
     Private Sub CheckStatusBar_DoWork(sender As Object, e As DoWorkEventArgs) Handles CheckStatusBar.DoWork
-        ShowToggle(lblStatusBar, "Status Bar", Toggle5, ShownOrHidden(StatusBarHidden()))
+        ShowToggle(lblStatusBar, "Status Bar", Toggle5, ShownOrHidden(BarHidden("immersive.status")))
     End Sub
 
     Private Sub CheckdontDisturb_DoWork(sender As Object, e As DoWorkEventArgs) Handles CheckdontDisturb.DoWork
@@ -252,7 +247,7 @@ Partial Public Class ModifySys
     End Sub
 
     Private Sub ToggleNavibar_DoWork(sender As Object, e As DoWorkEventArgs) Handles ToggleNavibar.DoWork
-        Toggling(PictureBox1, Label8, Sub() PutPolicyControl(e.Argument = "Hidden", StatusBarHidden()), Sub() CheckNaviBar_DoWork(sender, e))
+        Toggling(PictureBox1, Label8, Sub() PutPolicyControl(e.Argument = "Hidden", BarHidden("immersive.status")), Sub() CheckNaviBar_DoWork(sender, e))
     End Sub
 
     Private Sub Toggle5_Click(sender As Object, e As EventArgs) Handles Toggle5.Click
@@ -260,7 +255,7 @@ Partial Public Class ModifySys
     End Sub
 
     Private Sub ToggleStatusBar_DoWork(sender As Object, e As DoWorkEventArgs) Handles ToggleStatusBar.DoWork
-        Toggling(PictureBox8, Label9, Sub() PutPolicyControl(NavigationHidden(), Not StatusBarHidden()), Sub() CheckStatusBar_DoWork(sender, e))
+        Toggling(PictureBox8, Label9, Sub() PutPolicyControl(BarHidden("immersive.navigation"), Not BarHidden("immersive.status")), Sub() CheckStatusBar_DoWork(sender, e))
     End Sub
 
     Private Sub Toggle6_Click(sender As Object, e As EventArgs) Handles Toggle6.Click
