@@ -1,3 +1,4 @@
+Imports System.Reflection
 Imports AmazonFireToolbox
 
 Public Class QuickStatusTests
@@ -31,7 +32,7 @@ Public Class QuickStatusTests
         MakeRoot("ToolboxTheme=Terminal")
         Using form = OpenTiles("wifi,bt,custom(com.llamalab.automate/.AutomateTileService$Tile1),")
             Assert.Equal("WIFI,Bluetooth,Custom Tile 1", Items(form.lblAdded))
-            Assert.Equal("Airplane Mode,Do Not Disturb,Blue Shade,Low Power Mode,Camera,Auto-rotate,Cast,Location,Battery", Items(form.lbAvailable))
+            Assert.Equal("Airplane Mode,Do Not Disturb,Blue Shade,Low Power Mode,Camera,Auto-rotate,Cast,Location,Battery,Custom Tile 2", Items(form.lbAvailable))
         End Using
     End Sub
 
@@ -52,9 +53,9 @@ Public Class QuickStatusTests
             form.btnRestoreDef.PerformClick()
             Apply(form)
         End Using
-        Assert.Equal("wifi,bt,airplane,dnd,moonlight,lowpower,camera,rotation,cast,location,battery,", Tiles())
+        Assert.Equal("wifi,bt,airplane,dnd,moonlight,lowpower,camera,rotation,cast,location,battery,custom(com.llamalab.automate/.AutomateTileService$Tile1),custom(com.llamalab.automate/.AutomateTileService$Tile2),", Tiles())
         Using form = OpenTiles()
-            Assert.Equal("WIFI,Bluetooth,Airplane Mode,Do Not Disturb,Blue Shade,Low Power Mode,Camera,Auto-rotate,Cast,Location,Battery", Items(form.lblAdded))
+            Assert.Equal("WIFI,Bluetooth,Airplane Mode,Do Not Disturb,Blue Shade,Low Power Mode,Camera,Auto-rotate,Cast,Location,Battery,Custom Tile 1,Custom Tile 2", Items(form.lblAdded))
             Assert.Equal(0, form.lbAvailable.Items.Count)
         End Using
     End Sub
@@ -84,6 +85,20 @@ Public Class QuickStatusTests
             PumpUntil(Function() form.lblAdded.Items.Count = 8 AndAlso Not form.ReadConfiguration.IsBusy)
             Assert.False(form.gbOptions.Visible)
         End Using
+    End Sub
+
+    <Fact>
+    Sub ApplyIgnoresClicksWhileItRuns()
+        MakeRoot("ToolboxTheme=Terminal")
+        Using form = OpenTiles("wifi,")
+            form.Button1.PerformClick()
+            PumpUntil(Function() Application.OpenForms.Cast(Of Form)().Any(Function(window) window IsNot form AndAlso window.Text = form.Text))
+            ' Its question has no owner, so on Windows the button can still be clicked; Mono disables the form.
+            GetType(Button).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(form.Button1, {EventArgs.Empty})
+            ClickWhenShown("No")
+            PumpUntil(Function() Not form.ApplyTiles.IsBusy)
+        End Using
+        Assert.Equal("wifi,", Tiles())
     End Sub
 
     <Fact>

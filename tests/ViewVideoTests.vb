@@ -68,13 +68,14 @@ Public Class ViewVideoTests
     End Sub
 
     <Fact>
-    Sub AudioModeShowsTheClipsPage()
+    Sub AudioModeShowsTheClipsPageWithNoMessage()
         ViewVideo.VideoURL = "clip.mp3"
         ViewVideo.PlayAudio = True
         Using browser As New ViewVideo()
-            Dim answer As Windows.Forms.Timer = ClickWhenShown("OK")
+            Dim message As Windows.Forms.Timer = ClickWhenShown("OK")
             browser.Show()
-            Assert.False(answer.Enabled)
+            Assert.True(message.Enabled, "a message was there to click")
+            message.Stop()
             Assert.Equal("Toolbox Web Browser (URL: clip.mp3)", browser.Text)
             Assert.True(browser.Button3.Visible)
             Assert.DoesNotContain("Set the Hompage", LogText())

@@ -115,6 +115,10 @@ Partial Public Class QuickStatus
                     Invoke(Sub() lbAvailable.Items.Add("Low Power Mode"))
                 Case "WIFI"
                     Invoke(Sub() lbAvailable.Items.Add("WIFI"))
+                Case "Custom Tile 1"
+                    Invoke(Sub() lbAvailable.Items.Add("Custom Tile 1"))
+                Case "Custom Tile 2"
+                    Invoke(Sub() lbAvailable.Items.Add("Custom Tile 2"))
             End Select
             xx += 1
         End While
@@ -140,9 +144,9 @@ Partial Public Class QuickStatus
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        ' A gray button doubles as the busy flag set by the worker. It stops a second
-        ' RunWorkerAsync while the first is still running.
-        If Button1.ForeColor <> Color.Gray Then
+        ' The worker grays the button while it writes the tiles. IsBusy also covers the moments
+        ' before it grays it and after it restores the colour, so RunWorkerAsync never meets a busy worker.
+        If Button1.ForeColor <> Color.Gray AndAlso Not ApplyTiles.IsBusy Then
             ApplyTiles.RunWorkerAsync()
         Else
             Return
@@ -264,10 +268,14 @@ Partial Public Class QuickStatus
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         ' This writes the stock tile order straight to the device.
         adb("/c adb shell settings --user " & MainMenu.ForegroundUID & " put secure sysui_qs_tiles wifi,bt,airplane,dnd,moonlight,lowpower,camera,rotation", False)
+        ' A read still running is let finish first, as RunWorkerAsync throws while it is busy.
+        Do While ReadConfiguration.IsBusy
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop
         ' Both lists are emptied before the re-read, because the worker only appends.
         lbAvailable.Items.Clear()
         lblAdded.Items.Clear()
-        ' RunWorkerAsync throws if ReadConfiguration is still busy.
         ReadConfiguration.RunWorkerAsync()
         ' The toggle runs while the options box is open, so this closes it.
         btnToggleMore.PerformClick()

@@ -42,7 +42,7 @@ Public Class ViewVideo
         ' The id is placed into the URL exactly as given, with no encoding.
         strHTML = strHTML & "<iframe id='video' src='https://www.youtube.com/embed/" & VideoId & "?autoplay=" & AutoplayVideo & "' width='640' height='480' frameborder='0'></iframe>"
         strHTML = strHTML & "</body></html>"
-        WebBrowser1.DocumentText = String.Format(strHTML)
+        WebBrowser1.DocumentText = strHTML
 
         ' The result is always Nothing.
         Return YoutubeVideoEmbed
@@ -60,9 +60,7 @@ Public Class ViewVideo
         strHTML = strHTML & String.Format("<source src=""{0}"">", AudioClipPath)
         strHTML = strHTML & "</audio></body></html>"
 
-        MsgBox(strHTML)
-
-        WebBrowser1.DocumentText = String.Format(strHTML)
+        WebBrowser1.DocumentText = strHTML
 
         Return AudioClip
     End Function
@@ -154,7 +152,7 @@ Public Class ViewVideo
         If ShowURL = False Then
             Text = "Toolbox Web Browser"
         Else
-            Text = "Toolbox Web Browser (URL: " & WebBrowser1.DocumentTitle & ")"
+            Text = "Toolbox Web Browser (URL: " & e.Url.ToString() & ")"
         End If
 
         ' DocumentCompleted also fires for content set through DocumentText, so the loading panel
@@ -188,12 +186,12 @@ Public Class ViewVideo
 #Region "Disable Default Browser"
     Private Sub WebBrowser1_NewWindow(sender As Object, e As CancelEventArgs) Handles WebBrowser1.NewWindow
         ' Instead of opening a new window, the link of the focused element is loaded in this
-        ' control.
+        ' control. With no focused link the new window is only stopped.
         If AllowDefaultBrwsr = False Then
             'Prevent links from opening in the default web browser
-            Dim WebLink As String = WebBrowser1.Document.ActiveElement.GetAttribute("href")
+            Dim WebLink As String = WebBrowser1.Document.ActiveElement?.GetAttribute("href")
             e.Cancel = True
-            WebBrowser1.Navigate(WebLink)
+            If WebLink <> "" Then WebBrowser1.Navigate(WebLink)
         End If
     End Sub
 #End Region
@@ -247,7 +245,7 @@ Public Class ViewVideo
 #End Region
 
 #Region "Cleanup Webpage When Form Closes"
-    Private Sub ViewVideo_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub ViewVideo_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         Dispose()
     End Sub
 #End Region
@@ -266,14 +264,14 @@ Public Class ViewVideo
 
 #Region "Display Back Toolip (When Hovering Over Back Button)"
     Private Sub btnBackPage_MouseHover(sender As Object, e As EventArgs) Handles btnBackPage.MouseHover
-        Dim ToolTip1 As ToolTip = New ToolTip()
+        Static ToolTip1 As ToolTip = New ToolTip()
         ToolTip1.SetToolTip(btnBackPage, "Back: Go back to the previous webpage.")
     End Sub
 #End Region
 
 #Region "Display Forward Toolip (When Hovering Over Forward Button)"
     Private Sub btnForwardPage_MouseHover(sender As Object, e As EventArgs) Handles btnForwardPage.MouseHover
-        Dim ToolTip1 As ToolTip = New ToolTip()
+        Static ToolTip1 As ToolTip = New ToolTip()
         ToolTip1.SetToolTip(btnForwardPage, "Forward: Go back to the most recently viewed webpage.")
     End Sub
 #End Region
