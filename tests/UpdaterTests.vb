@@ -51,6 +51,21 @@ Public Class UpdaterTests
     End Sub
 
     <Fact>
+    Sub SettingsWithoutAThemeShowTheMessage()
+        MakeRoot("TBShortcutMade=1")
+        ApplyTheme.ToolboxTheme = "Teal"
+        Dim message As Windows.Forms.Timer = ClickWhenShown("OK")
+        Using theme As New ApplyTheme()
+            theme.SetToolboxTheme()
+        End Using
+        ' The program's end posts a quit message to the first thread's windows; it is taken here.
+        Dim settled As DateTime = DateTime.Now.AddSeconds(1)
+        PumpUntil(Function() DateTime.Now > settled)
+        Assert.False(message.Enabled)
+        Assert.Equal("Teal", ApplyTheme.ToolboxTheme)
+    End Sub
+
+    <Fact>
     Sub SetThemePaintsEveryNestedControl()
         Using theme As New ApplyTheme(), window As New Form(), outer As New Panel(), inner As New Panel(), label As New Label()
             theme.SetToolboxTheme("DeepRed")
@@ -76,6 +91,21 @@ Public Class UpdaterTests
         MakeRoot("ToolboxTheme=Terminal")
         ClickWhenShown("No")
         Assert.Equal((False, "No"), CheckBoxMsgbox.ShowDialog("An update is ready.", "Toolbox Updater"))
+    End Sub
+
+    <Fact>
+    Sub PromptClosedWithoutAnAnswerGivesNoButtonAfterAnAnsweredOne()
+        MakeRoot("ToolboxTheme=Terminal")
+        ClickWhenShown("Yes")
+        CheckBoxMsgbox.ShowDialog("An update is ready.", "Toolbox Updater")
+        Dim closer As New Windows.Forms.Timer() With {.Interval = 100}
+        AddHandler closer.Tick,
+            Sub()
+                closer.Stop()
+                Application.OpenForms.Cast(Of Form)().First(Function(window) window.Text = "Toolbox Updater").Close()
+            End Sub
+        closer.Start()
+        Assert.Equal((False, CStr(Nothing)), CheckBoxMsgbox.ShowDialog("An update is ready.", "Toolbox Updater"))
     End Sub
 
     <Fact>

@@ -8,7 +8,7 @@ Public Class MainMenu
     Public Shared ForegroundUID As String = "0"
 
     Private Sub MainMenu_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        ApplyTheme.Show()
+        If Not ApplyTheme.Settle() Then Return
         TBShortcut.Show()
         ForegroundUID = ForegroundUser()
         ApplyTheme.SetTheme(Me)

@@ -17,6 +17,19 @@ Public Class ApplyTheme
     ''' </summary>
     Private Shared SupportedThemes() As String = {"Terminal", "ClassicBlue", "Teal", "EurasianTeal", "DeepRed", "PurPur"}
 
+    ''' <summary>
+    ''' Shows the hidden form, so that it settles ToolboxTheme. False when an unsupported theme
+    ''' ended the program while the form was being shown.
+    ''' </summary>
+    Public Shared Function Settle() As Boolean
+        Try
+            My.Forms.ApplyTheme.Show()
+            Return True
+        Catch ex As ObjectDisposedException
+            Return False
+        End Try
+    End Function
+
     Private Sub ApplyTheme_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Hide() 'hides the window that's not meant to be shown.
 
@@ -29,9 +42,10 @@ Public Class ApplyTheme
         Dim FoundTheme As String
         ' With no name given, the theme comes from the first settings line containing
         ' "ToolboxTheme=", e.g. "ToolboxTheme=DeepRed" gives "DeepRed".
+        ' A file with no such line gives no name, which is then refused as unsupported.
         If SelectedTheme = "" Then
             Dim LoadedSettings() As String = File.ReadAllLines($"{rootDirectory}\bin\Settings\Settings.txt")
-            FoundTheme = LoadedSettings.FirstOrDefault(Function(x) x.Contains("ToolboxTheme=")).Replace("ToolboxTheme=", "")
+            FoundTheme = LoadedSettings.FirstOrDefault(Function(x) x.Contains("ToolboxTheme="))?.Replace("ToolboxTheme=", "")
         Else
             FoundTheme = SelectedTheme
             ' Spaces are dropped so "Classic Blue" matches "ClassicBlue".

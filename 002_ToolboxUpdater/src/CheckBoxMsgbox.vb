@@ -11,6 +11,7 @@ Public Class CheckBoxMsgbox
     Public Shared Function ShowDialog(Text As String, caption As String,
          Optional OKMessage As Boolean = False) As (DontShowAgain As Boolean, Button As String)
         prompt = New Form()
+        ButtonClicked = Nothing
         ApplyTheme.SetTheme(prompt)
         ' SetTheme sets only backgrounds, so the text colour is set here.
         prompt.ForeColor = Color.White
@@ -72,7 +73,7 @@ Public Class CheckBoxMsgbox
         prompt.Controls.Add(FlowLayoutPanel1)
         prompt.Activate()
         ' Blocks until the window closes; ButtonClicked is set only by the two handlers, to "Yes"
-        ' or "No".
+        ' or "No", and stays Nothing when the window is closed another way.
         prompt.ShowDialog()
         prompt.Dispose()
         Return (chk.Checked, ButtonClicked)

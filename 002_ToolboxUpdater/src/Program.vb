@@ -5,12 +5,7 @@
 ''' </summary>
 Module Program
     Sub Main(args As String())
-        Try
-            ApplyTheme.Show()
-        Catch ex As ObjectDisposedException
-            ' An unsupported theme: ApplyTheme ended the program while it was being shown.
-            Return
-        End Try
+        If Not ApplyTheme.Settle() Then Return
         Dim answer = CheckBoxMsgbox.ShowDialog(args(0), args(1), args.Length > 2 AndAlso args(2) = "ok")
         Console.WriteLine($"{answer.Button} {answer.DontShowAgain}")
     End Sub
