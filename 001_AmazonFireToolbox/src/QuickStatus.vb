@@ -144,9 +144,9 @@ Partial Public Class QuickStatus
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        ' The worker grays the button while it writes the tiles. IsBusy also covers the moments
-        ' before it grays it and after it restores the colour, so RunWorkerAsync never meets a busy worker.
-        If Button1.ForeColor <> Color.Gray AndAlso Not ApplyTiles.IsBusy Then
+        ' The worker grays the button only while it runs, so IsBusy covers that and also the
+        ' moments before it grays it and after it restores the colour.
+        If Not ApplyTiles.IsBusy Then
             ApplyTiles.RunWorkerAsync()
         Else
             Return
