@@ -1,5 +1,4 @@
 Imports System.ComponentModel
-Imports System.Reflection
 Imports AmazonFireToolbox
 
 Public Class ModifySysTests
@@ -20,12 +19,6 @@ Public Class ModifySysTests
         PumpUntil(Function() rows.All(Function(row) Not row.Text.Contains("Checking")))
         Return form
     End Function
-
-    ''' <summary>Raises a control's event as the user's action does, then waits for the worker.</summary>
-    Private Shared Sub Raise(control As Control, onEvent As String, worker As BackgroundWorker)
-        control.GetType().GetMethod(onEvent, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(control, {EventArgs.Empty})
-        PumpUntil(Function() Not worker.IsBusy)
-    End Sub
 
     Private Shared Sub Choose(box As ComboBox, item As String, worker As BackgroundWorker)
         box.SelectedItem = item

@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports AmazonFireToolbox
 
 Public Class QuickStatusTests
@@ -93,10 +92,9 @@ Public Class QuickStatusTests
         Using form = OpenTiles("wifi,")
             form.Button1.PerformClick()
             PumpUntil(Function() Application.OpenForms.Cast(Of Form)().Any(Function(window) window IsNot form AndAlso window.Text = form.Text))
-            ' Its question has no owner, so on Windows the button can still be clicked; Mono disables the form.
-            GetType(Button).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(form.Button1, {EventArgs.Empty})
             ClickWhenShown("No")
-            PumpUntil(Function() Not form.ApplyTiles.IsBusy)
+            ' Its question has no owner, so on Windows the button can still be clicked; Mono disables the form.
+            Raise(form.Button1, "OnClick", form.ApplyTiles)
         End Using
         Assert.Equal("wifi,", Tiles())
     End Sub

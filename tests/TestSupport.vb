@@ -1,3 +1,5 @@
+Imports System.ComponentModel
+Imports System.Reflection
 Imports System.Threading
 Imports AmazonFireToolbox
 
@@ -39,6 +41,12 @@ Module TestSupport
         Dim file As String = Path.Combine(Environment.GetEnvironmentVariable("ADB_STANDIN_DIR"), name)
         Directory.CreateDirectory(Path.GetDirectoryName(file))
         IO.File.WriteAllText(file, content)
+    End Sub
+
+    ''' <summary>Raises a control's event as the user's action does, then waits for the worker.</summary>
+    Sub Raise(control As Control, onEvent As String, worker As BackgroundWorker)
+        control.GetType().GetMethod(onEvent, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(control, {EventArgs.Empty})
+        PumpUntil(Function() Not worker.IsBusy)
     End Sub
 
     ''' <summary>Runs this thread's messages until the condition holds.</summary>
