@@ -153,7 +153,7 @@ Partial Public Class QuickStatus
         End If
     End Sub
 
-    Private Sub BackgroundWorker1_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles ApplyTiles.DoWork
+    Private Sub ApplyTiles_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles ApplyTiles.DoWork
         'first get and save all the background worker values prior to calling the background threads. 
         'each thread can only edit whats created or called by its own thread and not that of another from a different function.
         Dim lblCount
