@@ -13,7 +13,7 @@ Public Class QuickStatusTests
         End If
         Dim form As New QuickStatus()
         form.Show()
-        PumpUntil(Function() form.lblAdded.Items.Count + form.lbAvailable.Items.Count > 0 AndAlso Not form.ReadConfiguration.IsBusy)
+        PumpUntil(Function() form.lbAdded.Items.Count + form.lbAvailable.Items.Count > 0 AndAlso Not form.ReadConfiguration.IsBusy)
         Return form
     End Function
 
@@ -30,7 +30,7 @@ Public Class QuickStatusTests
     Sub OpensWithTheDeviceTilesActiveAndTheKnownRestInactive()
         MakeRoot("ToolboxTheme=Terminal")
         Using form = OpenTiles("wifi,bt,custom(com.llamalab.automate/.AutomateTileService$Tile1),")
-            Assert.Equal("WIFI,Bluetooth,Custom Tile 1", Items(form.lblAdded))
+            Assert.Equal("WIFI,Bluetooth,Custom Tile 1", Items(form.lbAdded))
             Assert.Equal("Airplane Mode,Do Not Disturb,Blue Shade,Low Power Mode,Camera,Auto-rotate,Cast,Location,Battery,Custom Tile 2", Items(form.lbAvailable))
         End Using
     End Sub
@@ -39,7 +39,7 @@ Public Class QuickStatusTests
     Sub OpensWithTheStockDefaultsWhenTheDeviceHasNone()
         MakeRoot("ToolboxTheme=Terminal")
         Using form = OpenTiles()
-            Assert.Equal("WIFI,Bluetooth,Airplane Mode,Do Not Disturb,Blue Shade,Low Power Mode,Camera,Auto-rotate", Items(form.lblAdded))
+            Assert.Equal("WIFI,Bluetooth,Airplane Mode,Do Not Disturb,Blue Shade,Low Power Mode,Camera,Auto-rotate", Items(form.lbAdded))
             Assert.Equal("Cast,Location,Battery,Custom Tile 1,Custom Tile 2", Items(form.lbAvailable))
         End Using
     End Sub
@@ -54,7 +54,7 @@ Public Class QuickStatusTests
         End Using
         Assert.Equal("wifi,bt,airplane,dnd,moonlight,lowpower,camera,rotation,cast,location,battery,custom(com.llamalab.automate/.AutomateTileService$Tile1),custom(com.llamalab.automate/.AutomateTileService$Tile2),", Tiles())
         Using form = OpenTiles()
-            Assert.Equal("WIFI,Bluetooth,Airplane Mode,Do Not Disturb,Blue Shade,Low Power Mode,Camera,Auto-rotate,Cast,Location,Battery,Custom Tile 1,Custom Tile 2", Items(form.lblAdded))
+            Assert.Equal("WIFI,Bluetooth,Airplane Mode,Do Not Disturb,Blue Shade,Low Power Mode,Camera,Auto-rotate,Cast,Location,Battery,Custom Tile 1,Custom Tile 2", Items(form.lbAdded))
             Assert.Equal(0, form.lbAvailable.Items.Count)
         End Using
     End Sub
@@ -65,7 +65,7 @@ Public Class QuickStatusTests
         SetDevice("packages", "com.llamalab.automate" & vbLf)
         Using form = OpenTiles("wifi,bt,")
             form.Button4.PerformClick()
-            Assert.Equal(0, form.lblAdded.Items.Count)
+            Assert.Equal(0, form.lbAdded.Items.Count)
             Apply(form)
         End Using
         Assert.Equal("", Tiles())
@@ -81,7 +81,7 @@ Public Class QuickStatusTests
             form.Button2.PerformClick()
             Assert.False(answer.Enabled)
             Assert.Equal(Stock, Tiles())
-            PumpUntil(Function() form.lblAdded.Items.Count = 8 AndAlso Not form.ReadConfiguration.IsBusy)
+            PumpUntil(Function() form.lbAdded.Items.Count = 8 AndAlso Not form.ReadConfiguration.IsBusy)
             Assert.False(form.gbOptions.Visible)
         End Using
     End Sub

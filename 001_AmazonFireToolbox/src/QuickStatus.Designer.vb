@@ -37,7 +37,7 @@ Partial Class QuickStatus
         Me.ADBStream = New System.ComponentModel.BackgroundWorker()
         Me.ReadConfiguration = New System.ComponentModel.BackgroundWorker()
         Me.lbAvailable = New System.Windows.Forms.ListBox()
-        Me.lblAdded = New System.Windows.Forms.ListBox()
+        Me.lbAdded = New System.Windows.Forms.ListBox()
         Me.Label4 = New System.Windows.Forms.Label()
         Me.Label8 = New System.Windows.Forms.Label()
         Me.Button1 = New System.Windows.Forms.Button()
@@ -240,16 +240,16 @@ Partial Class QuickStatus
         Me.lbAvailable.Size = New System.Drawing.Size(290, 199)
         Me.lbAvailable.TabIndex = 81
         '
-        'lblAdded
+        'lbAdded
         '
-        Me.lblAdded.AllowDrop = True
-        Me.lblAdded.BackColor = System.Drawing.SystemColors.InactiveCaptionText
-        Me.lblAdded.ForeColor = System.Drawing.SystemColors.HighlightText
-        Me.lblAdded.FormattingEnabled = True
-        Me.lblAdded.Location = New System.Drawing.Point(356, 21)
-        Me.lblAdded.Name = "lblAdded"
-        Me.lblAdded.Size = New System.Drawing.Size(308, 199)
-        Me.lblAdded.TabIndex = 84
+        Me.lbAdded.AllowDrop = True
+        Me.lbAdded.BackColor = System.Drawing.SystemColors.InactiveCaptionText
+        Me.lbAdded.ForeColor = System.Drawing.SystemColors.HighlightText
+        Me.lbAdded.FormattingEnabled = True
+        Me.lbAdded.Location = New System.Drawing.Point(356, 21)
+        Me.lbAdded.Name = "lbAdded"
+        Me.lbAdded.Size = New System.Drawing.Size(308, 199)
+        Me.lbAdded.TabIndex = 84
         '
         'Label4
         '
@@ -382,7 +382,7 @@ Partial Class QuickStatus
         Me.pnlTileMgr.Controls.Add(Me.Button14)
         Me.pnlTileMgr.Controls.Add(Me.Button13)
         Me.pnlTileMgr.Controls.Add(Me.Button12)
-        Me.pnlTileMgr.Controls.Add(Me.lblAdded)
+        Me.pnlTileMgr.Controls.Add(Me.lbAdded)
         Me.pnlTileMgr.Controls.Add(Me.lbAvailable)
         Me.pnlTileMgr.Controls.Add(Me.Load1)
         Me.pnlTileMgr.Controls.Add(Me.Label9)

@@ -8,7 +8,7 @@ Partial Public Class QuickStatus
     Friend WithEvents btnToggleMore As Button
     Friend WithEvents ReadConfiguration As System.ComponentModel.BackgroundWorker
     Friend WithEvents lbAvailable As ListBox
-    Friend WithEvents lblAdded As ListBox
+    Friend WithEvents lbAdded As ListBox
     Friend WithEvents Button1 As Button
     Friend WithEvents ApplyTiles As System.ComponentModel.BackgroundWorker
     Friend WithEvents gbOptions As GroupBox
@@ -32,37 +32,37 @@ Partial Public Class QuickStatus
             Dim x As String = split1(xx)
             Select Case x
                 Case "wifi"
-                    Invoke(Sub() lblAdded.Items.Add("WIFI"))
+                    Invoke(Sub() lbAdded.Items.Add("WIFI"))
                     tempstring2 = tempstring2.Replace("WIFI,", "")
                 Case "bt"
-                    Invoke(Sub() lblAdded.Items.Add("Bluetooth"))
+                    Invoke(Sub() lbAdded.Items.Add("Bluetooth"))
                     tempstring2 = tempstring2.Replace("Bluetooth,", "")
                 Case "airplane"
-                    Invoke(Sub() lblAdded.Items.Add("Airplane Mode"))
+                    Invoke(Sub() lbAdded.Items.Add("Airplane Mode"))
                     tempstring2 = tempstring2.Replace("Airplane Mode,", "")
                 Case "dnd"
-                    Invoke(Sub() lblAdded.Items.Add("Do Not Disturb"))
+                    Invoke(Sub() lbAdded.Items.Add("Do Not Disturb"))
                     tempstring2 = tempstring2.Replace("Do Not Disturb,", "")
                 Case "moonlight"
-                    Invoke(Sub() lblAdded.Items.Add("Blue Shade"))
+                    Invoke(Sub() lbAdded.Items.Add("Blue Shade"))
                     tempstring2 = tempstring2.Replace("Blue Shade,", "")
                 Case "lowpower"
-                    Invoke(Sub() lblAdded.Items.Add("Low Power Mode"))
+                    Invoke(Sub() lbAdded.Items.Add("Low Power Mode"))
                     tempstring2 = tempstring2.Replace("Low Power Mode,", "")
                 Case "camera"
-                    Invoke(Sub() lblAdded.Items.Add("Camera"))
+                    Invoke(Sub() lbAdded.Items.Add("Camera"))
                     tempstring2 = tempstring2.Replace("Camera,", "")
                 Case "rotation"
-                    Invoke(Sub() lblAdded.Items.Add("Auto-rotate"))
+                    Invoke(Sub() lbAdded.Items.Add("Auto-rotate"))
                     tempstring2 = tempstring2.Replace("Auto-rotate,", "")
                 Case "cast"
-                    Invoke(Sub() lblAdded.Items.Add("Cast"))
+                    Invoke(Sub() lbAdded.Items.Add("Cast"))
                     tempstring2 = tempstring2.Replace("Cast,", "")
                 Case "location"
-                    Invoke(Sub() lblAdded.Items.Add("Location"))
+                    Invoke(Sub() lbAdded.Items.Add("Location"))
                     tempstring2 = tempstring2.Replace("Location,", "")
                 Case "battery"
-                    Invoke(Sub() lblAdded.Items.Add("Battery"))
+                    Invoke(Sub() lbAdded.Items.Add("Battery"))
                     tempstring2 = tempstring2.Replace("Battery,", "")
 
             End Select
@@ -75,10 +75,10 @@ Partial Public Class QuickStatus
                     temp1 = temp1.Replace(")", "").Trim()
                     Select Case temp1
                         Case "Tile1"
-                            Invoke(Sub() lblAdded.Items.Add("Custom Tile 1"))
+                            Invoke(Sub() lbAdded.Items.Add("Custom Tile 1"))
                             tempstring2 = tempstring2.Replace("Custom Tile 1,", "")
                         Case "Tile2"
-                            Invoke(Sub() lblAdded.Items.Add("Custom Tile 2"))
+                            Invoke(Sub() lbAdded.Items.Add("Custom Tile 2"))
                             tempstring2 = tempstring2.Replace("Custom Tile 2,", "")
                     End Select
                 End If
@@ -126,15 +126,15 @@ Partial Public Class QuickStatus
         If tempstring.Contains("null") Then
             'remove all the controls from the board and reset them to the defaults.
             Invoke(Sub() lbAvailable.Items.Clear())
-            Invoke(Sub() lblAdded.Items.Clear())
-            Invoke(Sub() lblAdded.Items.Add("WIFI"))
-            Invoke(Sub() lblAdded.Items.Add("Bluetooth"))
-            Invoke(Sub() lblAdded.Items.Add("Airplane Mode"))
-            Invoke(Sub() lblAdded.Items.Add("Do Not Disturb"))
-            Invoke(Sub() lblAdded.Items.Add("Blue Shade"))
-            Invoke(Sub() lblAdded.Items.Add("Low Power Mode"))
-            Invoke(Sub() lblAdded.Items.Add("Camera"))
-            Invoke(Sub() lblAdded.Items.Add("Auto-rotate"))
+            Invoke(Sub() lbAdded.Items.Clear())
+            Invoke(Sub() lbAdded.Items.Add("WIFI"))
+            Invoke(Sub() lbAdded.Items.Add("Bluetooth"))
+            Invoke(Sub() lbAdded.Items.Add("Airplane Mode"))
+            Invoke(Sub() lbAdded.Items.Add("Do Not Disturb"))
+            Invoke(Sub() lbAdded.Items.Add("Blue Shade"))
+            Invoke(Sub() lbAdded.Items.Add("Low Power Mode"))
+            Invoke(Sub() lbAdded.Items.Add("Camera"))
+            Invoke(Sub() lbAdded.Items.Add("Auto-rotate"))
             Invoke(Sub() lbAvailable.Items.Add("Cast"))
             Invoke(Sub() lbAvailable.Items.Add("Location"))
             Invoke(Sub() lbAvailable.Items.Add("Battery"))
@@ -156,7 +156,7 @@ Partial Public Class QuickStatus
     Private Sub ApplyTiles_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles ApplyTiles.DoWork
         'first get and save all the background worker values prior to calling the background threads. 
         'each thread can only edit whats created or called by its own thread and not that of another from a different function.
-        Dim lblCount
+        Dim addedCount
         Invoke(Sub() Button1.ForeColor = Color.Gray)
         Invoke(Sub() lblTogg1.Visible = True)
         Invoke(Sub() Load1.Visible = True)
@@ -164,11 +164,11 @@ Partial Public Class QuickStatus
         Dim final As String = ""
 
         Dim x As Integer
-        ' Invoke waits for the UI thread to finish, so lblCount is set before the loop reads it.
-        Invoke(Sub() lblCount = lblAdded.Items.Count)
+        ' Invoke waits for the UI thread to finish, so addedCount is set before the loop reads it.
+        Invoke(Sub() addedCount = lbAdded.Items.Count)
         ' With no added tiles the loop does not run, and an empty list is written.
-        Do Until x = lblCount
-            Dim item As String = lblAdded.Items.Item(x).ToString()
+        Do Until x = addedCount
+            Dim item As String = lbAdded.Items.Item(x).ToString()
             Select Case item
                 Case "WIFI"
                     ' Entries are appended with a trailing comma. For example, WIFI then Bluetooth
@@ -254,14 +254,14 @@ Partial Public Class QuickStatus
 
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
         'moves every added tile back to the available list
-        lbAvailable.Items.AddRange(lblAdded.Items)
-        lblAdded.Items.Clear()
+        lbAvailable.Items.AddRange(lbAdded.Items)
+        lbAdded.Items.Clear()
     End Sub
 
     Private Sub btnRestoreDef_Click(sender As Object, e As EventArgs) Handles btnRestoreDef.Click
         ' This moves every available tile into the added list. Nothing is written to the device
         ' here.
-        lblAdded.Items.AddRange(lbAvailable.Items)
+        lbAdded.Items.AddRange(lbAvailable.Items)
         lbAvailable.Items.Clear()
     End Sub
 
@@ -275,7 +275,7 @@ Partial Public Class QuickStatus
         Loop
         ' Both lists are emptied before the re-read, because the worker only appends.
         lbAvailable.Items.Clear()
-        lblAdded.Items.Clear()
+        lbAdded.Items.Clear()
         ReadConfiguration.RunWorkerAsync()
         ' The toggle runs while the options box is open, so this closes it.
         btnToggleMore.PerformClick()
