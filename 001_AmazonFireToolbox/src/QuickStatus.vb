@@ -18,52 +18,52 @@ Partial Public Class QuickStatus
         ' Each name keeps its trailing comma so that Replace("Name,", "") can drop it. The last
         ' entry needs one too, or it could never be removed. What survives this loop becomes the
         ' available list.
-        Dim tempstring2 As String = "WIFI,Bluetooth,Airplane Mode,Do Not Disturb,Blue Shade,Low Power Mode,Camera,Auto-rotate,Cast,Location,Battery,Custom Tile 1,Custom Tile 2,Custom Tile 3,Custom Tile 4,Custom Tile 5,Custom Tile 6,"
+        Dim availableTiles As String = "WIFI,Bluetooth,Airplane Mode,Do Not Disturb,Blue Shade,Low Power Mode,Camera,Auto-rotate,Cast,Location,Battery,Custom Tile 1,Custom Tile 2,Custom Tile 3,Custom Tile 4,Custom Tile 5,Custom Tile 6,"
         ' DoWork runs on a worker thread, so every list change below goes through Invoke to run on
         ' the UI thread.
-        Dim tempstring As String = adb("/c adb shell settings --user " & MainMenu.ForegroundUID & " get secure sysui_qs_tiles", False)
-        tempstring = tempstring.Trim()
+        Dim deviceTiles As String = adb("/c adb shell settings --user " & MainMenu.ForegroundUID & " get secure sysui_qs_tiles", False)
+        deviceTiles = deviceTiles.Trim()
         ' RemoveEmptyEntries skips the trailing comma that the apply step always writes.
-        Dim split1() = tempstring.Split(",".ToCharArray(), StringSplitOptions.RemoveEmptyEntries)
-        Dim qty = split1.Count
+        Dim deviceEntries() = deviceTiles.Split(",".ToCharArray(), StringSplitOptions.RemoveEmptyEntries)
+        Dim qty = deviceEntries.Count
         Dim xx As Integer = 0
 
         While xx <> qty
-            Dim x As String = split1(xx)
+            Dim x As String = deviceEntries(xx)
             Select Case x
                 Case "wifi"
                     Invoke(Sub() lbAdded.Items.Add("WIFI"))
-                    tempstring2 = tempstring2.Replace("WIFI,", "")
+                    availableTiles = availableTiles.Replace("WIFI,", "")
                 Case "bt"
                     Invoke(Sub() lbAdded.Items.Add("Bluetooth"))
-                    tempstring2 = tempstring2.Replace("Bluetooth,", "")
+                    availableTiles = availableTiles.Replace("Bluetooth,", "")
                 Case "airplane"
                     Invoke(Sub() lbAdded.Items.Add("Airplane Mode"))
-                    tempstring2 = tempstring2.Replace("Airplane Mode,", "")
+                    availableTiles = availableTiles.Replace("Airplane Mode,", "")
                 Case "dnd"
                     Invoke(Sub() lbAdded.Items.Add("Do Not Disturb"))
-                    tempstring2 = tempstring2.Replace("Do Not Disturb,", "")
+                    availableTiles = availableTiles.Replace("Do Not Disturb,", "")
                 Case "moonlight"
                     Invoke(Sub() lbAdded.Items.Add("Blue Shade"))
-                    tempstring2 = tempstring2.Replace("Blue Shade,", "")
+                    availableTiles = availableTiles.Replace("Blue Shade,", "")
                 Case "lowpower"
                     Invoke(Sub() lbAdded.Items.Add("Low Power Mode"))
-                    tempstring2 = tempstring2.Replace("Low Power Mode,", "")
+                    availableTiles = availableTiles.Replace("Low Power Mode,", "")
                 Case "camera"
                     Invoke(Sub() lbAdded.Items.Add("Camera"))
-                    tempstring2 = tempstring2.Replace("Camera,", "")
+                    availableTiles = availableTiles.Replace("Camera,", "")
                 Case "rotation"
                     Invoke(Sub() lbAdded.Items.Add("Auto-rotate"))
-                    tempstring2 = tempstring2.Replace("Auto-rotate,", "")
+                    availableTiles = availableTiles.Replace("Auto-rotate,", "")
                 Case "cast"
                     Invoke(Sub() lbAdded.Items.Add("Cast"))
-                    tempstring2 = tempstring2.Replace("Cast,", "")
+                    availableTiles = availableTiles.Replace("Cast,", "")
                 Case "location"
                     Invoke(Sub() lbAdded.Items.Add("Location"))
-                    tempstring2 = tempstring2.Replace("Location,", "")
+                    availableTiles = availableTiles.Replace("Location,", "")
                 Case "battery"
                     Invoke(Sub() lbAdded.Items.Add("Battery"))
-                    tempstring2 = tempstring2.Replace("Battery,", "")
+                    availableTiles = availableTiles.Replace("Battery,", "")
 
             End Select
             ' A custom entry such as "custom(com.llamalab.automate/.AutomateTileService$Tile1)"
@@ -71,27 +71,27 @@ Partial Public Class QuickStatus
             If x.Contains("custom") Then
                 If x.Contains("$") Then
                     'get the part that follows the $ delimiter
-                    Dim temp1 As String = x.Split("$".ToCharArray(), StringSplitOptions.RemoveEmptyEntries)(1)
-                    temp1 = temp1.Replace(")", "").Trim()
-                    Select Case temp1
+                    Dim tileId As String = x.Split("$".ToCharArray(), StringSplitOptions.RemoveEmptyEntries)(1)
+                    tileId = tileId.Replace(")", "").Trim()
+                    Select Case tileId
                         Case "Tile1"
                             Invoke(Sub() lbAdded.Items.Add("Custom Tile 1"))
-                            tempstring2 = tempstring2.Replace("Custom Tile 1,", "")
+                            availableTiles = availableTiles.Replace("Custom Tile 1,", "")
                         Case "Tile2"
                             Invoke(Sub() lbAdded.Items.Add("Custom Tile 2"))
-                            tempstring2 = tempstring2.Replace("Custom Tile 2,", "")
+                            availableTiles = availableTiles.Replace("Custom Tile 2,", "")
                     End Select
                 End If
             End If
             xx += 1
         End While
         '-----------------available tiles being found here--------------------
-        Dim split2() = tempstring2.Split(",".ToCharArray(), StringSplitOptions.RemoveEmptyEntries)
-        qty = split2.Count
+        Dim availableEntries() = availableTiles.Split(",".ToCharArray(), StringSplitOptions.RemoveEmptyEntries)
+        qty = availableEntries.Count
         xx = 0
 
         While xx <> qty
-            Dim x As String = split2(xx)
+            Dim x As String = availableEntries(xx)
             Select Case x
                 Case "Airplane Mode"
                     Invoke(Sub() lbAvailable.Items.Add("Airplane Mode"))
@@ -123,7 +123,7 @@ Partial Public Class QuickStatus
             xx += 1
         End While
         'if null present then read the defaults and apply
-        If tempstring.Contains("null") Then
+        If deviceTiles.Contains("null") Then
             'remove all the controls from the board and reset them to the defaults.
             Invoke(Sub() lbAvailable.Items.Clear())
             Invoke(Sub() lbAdded.Items.Clear())
@@ -206,9 +206,9 @@ Partial Public Class QuickStatus
         Invoke(Sub() lblTogg1.Visible = False)
         Invoke(Sub() Load1.Visible = False)
         Invoke(Sub() Button1.ForeColor = SystemColors.HighlightText)
-        Dim part = adb("/c adb shell ""pm list packages --user " & MainMenu.ForegroundUID & " | grep com.llamalab.automate""", False)
-        part.TrimEnd().TrimStart()
-        If part.Contains("package:com.llamalab.automate") Then
+        Dim automatePackage = adb("/c adb shell ""pm list packages --user " & MainMenu.ForegroundUID & " | grep com.llamalab.automate""", False)
+        automatePackage.TrimEnd().TrimStart()
+        If automatePackage.Contains("package:com.llamalab.automate") Then
             Try
                 ' This only runs when Automate is on the device. The copy does not overwrite, so a
                 ' repeat run throws and the error is ignored.
