@@ -32,7 +32,6 @@ Public Class ViewVideo
 
 #Region "Embedding Video"
     Function EmbedVideo(VideoId As String) 'get the youtube video's id
-        Dim YoutubeVideoEmbed As Object = Nothing
         Dim strHTML As String
 
         strHTML = "<html><head>"
@@ -44,14 +43,12 @@ Public Class ViewVideo
         strHTML = strHTML & "</body></html>"
         WebBrowser1.DocumentText = strHTML
 
-        ' The result is always Nothing.
-        Return YoutubeVideoEmbed
+        Return Nothing
     End Function
 #End Region
 
 #Region "Play Audio (Mp3)"
     Function PlayAudioClip(AudioClipPath As String)
-        Dim AudioClip As Object = Nothing
         Dim strHTML As String
 
         strHTML = "<html><head>"
@@ -62,7 +59,7 @@ Public Class ViewVideo
 
         WebBrowser1.DocumentText = strHTML
 
-        Return AudioClip
+        Return Nothing
     End Function
 #End Region
 
@@ -211,11 +208,9 @@ Public Class ViewVideo
 #Region "Load Form As Resizable"
     Private Sub ViewVideo_ResizeEnd(sender As Object, e As EventArgs) Handles Me.ResizeEnd
         If AllowResize = True Then 'Move Web browser
-            Dim getBrowerSize As System.Drawing.Size
-            getBrowerSize = Me.Size
             ' Size.ToString gives text like "{Width=927, Height=518}", which this strips down to
             ' "927 518" and then splits into {"927", "518"}.
-            Dim browserSize() As String = getBrowerSize.ToString.Replace("{Width=", "").Replace("}", "").Replace("Height=", "").Replace(",", "").Split(" ".ToCharArray, StringSplitOptions.RemoveEmptyEntries)
+            Dim browserSize() As String = Me.Size.ToString.Replace("{Width=", "").Replace("}", "").Replace("Height=", "").Replace(",", "").Split(" ".ToCharArray, StringSplitOptions.RemoveEmptyEntries)
             Dim browserWidth As String = browserSize(0)
             Dim browserHeight As String = browserSize(1)
 
